@@ -4,7 +4,7 @@ Public Class Form1
     ''' Handles binds to the go button; renaming a control's WithEvents field breaks this clause.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-
+        WebBrowser1.Navigate(ComboBox1.Text)
     End Sub
 
     Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click
