@@ -1,5 +1,9 @@
 Public Class Form1
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        WebBrowser1.Navigate(My.Settings.HomePage)
+    End Sub
+
     ''' <summary>
     ''' Handles binds to the go button; renaming a control's WithEvents field breaks this clause.
     ''' </summary>
@@ -16,7 +20,8 @@ Public Class Form1
     ''' Raised by the Settings entry under the telbetix menu.
     ''' </summary>
     Private Sub SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SToolStripMenuItem.Click
-
+        Dim homePage As String = InputBox("Home page", "Settings", My.Settings.HomePage)
+        If homePage <> "" Then My.Settings.HomePage = homePage
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click

@@ -38,6 +38,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://google.com")> _
+        Public Property HomePage() As String
+            Get
+                Return CType(Me("HomePage"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("HomePage") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
