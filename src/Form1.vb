@@ -27,4 +27,8 @@ Public Class Form1
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
 
     End Sub
+
+    Private Sub AireToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AireToolStripMenuItem.Click
+        WebBrowser1.Navigate(CStr(AireToolStripMenuItem.Tag))
+    End Sub
 End Class

@@ -10,6 +10,17 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AireNavigatesToItsTag()
+        Using form As New Form1()
+            form.Show()
+            form.ComboBox1.Text = "http://127.0.0.1:8000/page.html"
+            form.Button1.PerformClick()
+            form.AireToolStripMenuItem.PerformClick()
+            Assert.Equal("http://google.com/", form.WebBrowser1.Url.ToString())
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("OK")>
     <InlineData("Cancel")>
