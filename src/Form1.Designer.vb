@@ -31,7 +31,7 @@ Partial Class Form1
         Me.AireToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
-        Me.SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -75,7 +75,7 @@ Partial Class Form1
         '
         'TelbetixToolStripMenuItem
         '
-        Me.TelbetixToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AireToolStripMenuItem, Me.ToolStripMenuItem1, Me.SToolStripMenuItem})
+        Me.TelbetixToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AireToolStripMenuItem, Me.ToolStripMenuItem1, Me.SettingsToolStripMenuItem})
         Me.TelbetixToolStripMenuItem.Name = "TelbetixToolStripMenuItem"
         Me.TelbetixToolStripMenuItem.Size = New System.Drawing.Size(61, 32)
         Me.TelbetixToolStripMenuItem.Text = "telbetix"
@@ -113,11 +113,11 @@ Partial Class Form1
         Me.RichTextBox1.TabIndex = 5
         Me.RichTextBox1.Text = ""
         '
-        'SToolStripMenuItem
+        'SettingsToolStripMenuItem
         '
-        Me.SToolStripMenuItem.Name = "SToolStripMenuItem"
-        Me.SToolStripMenuItem.Size = New System.Drawing.Size(265, 32)
-        Me.SToolStripMenuItem.Text = "Settings"
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(265, 32)
+        Me.SettingsToolStripMenuItem.Text = "Settings"
         '
         'ToolStripMenuItem1
         '
@@ -176,7 +176,7 @@ Partial Class Form1
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -19,7 +19,7 @@ Public Class Form1
     ''' <summary>
     ''' Raised by the Settings entry under the telbetix menu.
     ''' </summary>
-    Private Sub SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SToolStripMenuItem.Click
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
         Dim homePage As String = InputBox("Home page", "Settings", My.Settings.HomePage)
         If homePage <> "" Then My.Settings.HomePage = homePage
     End Sub

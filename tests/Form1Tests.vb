@@ -39,7 +39,7 @@ Public Class Form1Tests
             Using form As New Form1()
                 form.Show()
                 answer.Start()
-                form.SToolStripMenuItem.PerformClick()
+                form.SettingsToolStripMenuItem.PerformClick()
             End Using
             Assert.Equal(If(button = "OK", "localhost/home.html", before), settings.HomePage)
             Using opened As New Form1()
