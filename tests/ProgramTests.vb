@@ -8,7 +8,7 @@ Public Class ProgramTests
         info.EnvironmentVariables("MONO_BROWSER_ENGINE") = "webkit"
         Using program As Process = Process.Start(info)
             Dim exited As Boolean = program.WaitForExit(5000)
-            If Not exited Then Process.GetProcessById(program.Id).Kill()
+            If Not exited Then program.Kill()
             Assert.False(exited)
         End Using
     End Sub
